@@ -39,9 +39,8 @@ Public Class NestCatch
         Result_ListBox.Items.Add("---nestLevel2 START")
 
         Try
-            ' Integer division (\) throws DivideByZeroException, while / would give Infinity with
-            ' nothing caught. This catch handles it, so the outer handlers log nothing and both
-            ' END markers still print.
+            ' Integer division (\) throws DivideByZeroException. This catch handles it, so the
+            ' outer handlers log nothing and both END markers still print.
             zero = 10 \ zero
 
         Catch ex As Exception
